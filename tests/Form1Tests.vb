@@ -1,0 +1,30 @@
+''' <summary>
+''' The jobs of Form1, through the window as the program makes and shows it, against the PartDB
+''' that setup.sh loads, restored before each test.
+''' </summary>
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly form As Form1
+
+    Public Sub New()
+        RestorePartDB()
+        form = ShowForm1()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub OpeningShowsTheBumperTablesWithEveryPairDisabled()
+        For Each panel As Panel In Panels(form)
+            If panel.Tab = 0 Then
+                AssertShowsPartDB(panel)
+            End If
+            Assert.False(panel.Save.Enabled, panel.Table)
+            Assert.False(panel.Cancel.Enabled, panel.Table)
+        Next
+    End Sub
+
+End Class
