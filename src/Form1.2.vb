@@ -148,11 +148,11 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.BampaBetuchyousyoku.GetChanges.ToString()
             ' EndEdit commits the row still open in the binding source to the DataTable before
             ' Update runs. Update sends only rows already in the table, so without this step the
             ' last edit would not be saved.
             bsBampaBetuchyousyoku.EndEdit()
+            DsPartDB.BampaBetuchyousyoku.GetChanges.ToString()
             ' Update sends each added, modified and deleted row as an INSERT, UPDATE or DELETE,
             ' and accepts the row changes once they succeed.
             taBampaBetuchyousyoku.Update(Me.DsPartDB.BampaBetuchyousyoku)
@@ -195,8 +195,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.BampaJyoukenDB.GetChanges.ToString()
             bsBampaJyoukenDB.EndEdit()
+            DsPartDB.BampaJyoukenDB.GetChanges.ToString()
             taBampaJyoukenDB.Update(Me.DsPartDB.BampaJyoukenDB)
             MessageBox.Show("更新しました。", "ﾊﾞﾝﾊﾟｰ条件")
         Catch ex As Exception
@@ -223,8 +223,8 @@ Partial Public Class Form1
     Private Sub BtnEdit3_Click(sender As System.Object, e As System.EventArgs) Handles BtnEdit3.Click
         Try
             '画面を更新
-            DsPartDB.BampaTantaiDB.GetChanges.ToString()
             bsBampaTantaiDB.EndEdit()
+            DsPartDB.BampaTantaiDB.GetChanges.ToString()
             taBampaTantaiDB.Update(Me.DsPartDB.BampaTantaiDB)
             MessageBox.Show("更新しました。", "単体作業")
         Catch ex As Exception
@@ -251,8 +251,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.BanpaDB.GetChanges.ToString()
             bsBanpaDBB.EndEdit()
+            DsPartDB.BanpaDB.GetChanges.ToString()
             taBanpaDB.Update(Me.DsPartDB.BanpaDB)
             MessageBox.Show("更新しました。", "ﾊﾞﾝﾊﾟｰ作業")
         Catch ex As Exception
@@ -312,8 +312,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.SasyuDB.GetChanges.ToString()
             BsSasyuDB.EndEdit()
+            DsPartDB.SasyuDB.GetChanges.ToString()
             TaSasyuDB.Update(Me.DsPartDB.SasyuDB)
             MessageBox.Show("更新しました。", "ﾄﾞｱｻｯｼｭ作業")
         Catch ex As Exception
@@ -327,8 +327,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.Sutoraip.GetChanges.ToString()
             BsSutoraip.EndEdit()
+            DsPartDB.Sutoraip.GetChanges.ToString()
             TaSutoraip.Update(Me.DsPartDB.Sutoraip)
             MessageBox.Show("更新しました。", "ｽﾄﾗｲﾌﾟ作業")
         Catch ex As Exception
@@ -342,8 +342,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.SeelingDB.GetChanges.ToString()
             BsSeelingDB.EndEdit()
+            DsPartDB.SeelingDB.GetChanges.ToString()
             TaSeelingDB.Update(Me.DsPartDB.SeelingDB)
             MessageBox.Show("更新しました。", "ｼｰﾘﾝｸﾞ作業")
         Catch ex As Exception
@@ -357,8 +357,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.WaxDB.GetChanges.ToString()
             BsWaxDB.EndEdit()
+            DsPartDB.WaxDB.GetChanges.ToString()
             TaWaxDB.Update(Me.DsPartDB.WaxDB)
             MessageBox.Show("更新しました。", "防錆ﾜｯｸｽ作業")
         Catch ex As Exception
@@ -372,8 +372,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.BoothDB.GetChanges.ToString()
             BsBoothDB.EndEdit()
+            DsPartDB.BoothDB.GetChanges.ToString()
             TaBoothDB.Update(Me.DsPartDB.BoothDB)
             MessageBox.Show("更新しました。", "ﾌﾞｰｽ加算")
         Catch ex As Exception
@@ -387,8 +387,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.M_2Tone.GetChanges.ToString()
             BsM_2Tone.EndEdit()
+            DsPartDB.M_2Tone.GetChanges.ToString()
             TaM_2Tone.Update(Me.DsPartDB.M_2Tone)
             MessageBox.Show("更新しました。", "2ﾄｰﾝ加算")
         Catch ex As Exception
@@ -502,8 +502,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.NaibanPaintDB.GetChanges.ToString()
             BsNaibanPaintDB.EndEdit()
+            DsPartDB.NaibanPaintDB.GetChanges.ToString()
             TaNaibanPaintDB.Update(Me.DsPartDB.NaibanPaintDB)
             MessageBox.Show("更新しました。", "内板塗装作業")
         Catch ex As Exception
@@ -517,8 +517,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.TeiInpeiDB.GetChanges.ToString()
             BsTeiInpeiDB.EndEdit()
+            DsPartDB.TeiInpeiDB.GetChanges.ToString()
             TaTeiInpeiDB.Update(Me.DsPartDB.TeiInpeiDB)
             MessageBox.Show("更新しました。", "低隠蔽塗装割増")
         Catch ex As Exception
@@ -532,8 +532,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.M_2Tone.GetChanges.ToString()
             BsM_2Tone.EndEdit()
+            DsPartDB.M_2Tone.GetChanges.ToString()
             TaM_2Tone.Update(Me.DsPartDB.M_2Tone)
             MessageBox.Show("更新しました。", "2トーン割増")
         Catch ex As Exception
@@ -547,8 +547,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.PZairyohi.GetChanges.ToString()
             BsPZairyohi.EndEdit()
+            DsPartDB.PZairyohi.GetChanges.ToString()
             TaPZairyohi.Update(Me.DsPartDB.PZairyohi)
             MessageBox.Show("更新しました。", "塗装材料費")
         Catch ex As Exception
@@ -562,8 +562,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.Zairyo_warimasi.GetChanges.ToString()
             BsZairyo_warimasi.EndEdit()
+            DsPartDB.Zairyo_warimasi.GetChanges.ToString()
             TaZairyo_warimasi.Update(Me.DsPartDB.Zairyo_warimasi)
             MessageBox.Show("更新しました。", "塗装材料費割増")
         Catch ex As Exception
@@ -577,8 +577,8 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            DsPartDB.M_KihonSisu.GetChanges.ToString()
             BsM_KihonSisu.EndEdit()
+            DsPartDB.M_KihonSisu.GetChanges.ToString()
             TaM_KihonSisu.Update(Me.DsPartDB.M_KihonSisu)
             MessageBox.Show("更新しました。", "基礎加算")
         Catch ex As Exception

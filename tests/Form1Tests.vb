@@ -27,4 +27,16 @@ Public Class Form1Tests
         Next
     End Sub
 
+    <Fact>
+    Public Sub SaveWritesAnEditWhoseRowIsStillOpen()
+        Dim panel As Panel = Panels(form)(9)
+        SelectTab(form, panel.Tab)
+        Dim last As Integer = panel.Grid.Rows.Count - 1
+        EditCell(panel, last, "7.25")
+        Assert.Equal("更新しました。", ClickReadingMessage(panel.Save))
+        Assert.Equal(7.25, Stored(panel, panel.Column, panel.Grid.Rows(last).Cells(0).Value))
+        Assert.False(panel.Save.Enabled)
+        Assert.False(panel.Cancel.Enabled)
+    End Sub
+
 End Class
