@@ -532,10 +532,10 @@ Partial Public Class Form1
 
         Try
             '画面を更新
-            BsM_2Tone.EndEdit()
-            DsPartDB.M_2Tone.GetChanges.ToString()
-            TaM_2Tone.Update(Me.DsPartDB.M_2Tone)
-            MessageBox.Show("更新しました。", "2トーン割増")
+            BsSoridTone.EndEdit()
+            DsPartDB.SoridTone.GetChanges.ToString()
+            TaSoridTone.Update(Me.DsPartDB.SoridTone)
+            MessageBox.Show("更新しました。", "2コートソリッド割増")
         Catch ex As Exception
 
             Exit Sub
@@ -613,8 +613,8 @@ Partial Public Class Form1
 
     Private Sub BtnCanNai3_Click(sender As System.Object, e As System.EventArgs) Handles BtnCanNai3.Click
         Try
-            DgM_2Tone.CancelEdit()
-            TaM_2Tone.Fill(DsPartDB.M_2Tone)
+            DgSoridTone.CancelEdit()
+            TaSoridTone.Fill(DsPartDB.SoridTone)
 
         Catch ex As Exception
         End Try

@@ -39,4 +39,18 @@ Public Class Form1Tests
         Assert.False(panel.Cancel.Enabled)
     End Sub
 
+    <Fact>
+    Public Sub TwoCoatSolidSavesAndCancelsItsOwnTable()
+        Dim panel As Panel = Panels(form)(12)
+        SelectTab(form, panel.Tab)
+        EditCell(panel, 0, "0.95")
+        Assert.Equal("更新しました。", ClickReadingMessage(panel.Save))
+        Assert.Equal(0.95, Stored(panel, "Sisu", 1))
+        EditCell(panel, 0, "0.15")
+        ClickReadingMessage(panel.Cancel)
+        Assert.Equal(0.95, panel.Grid.Rows(0).Cells(2).Value)
+        Assert.False(panel.Save.Enabled)
+        Assert.False(panel.Cancel.Enabled)
+    End Sub
+
 End Class
