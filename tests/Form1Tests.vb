@@ -28,27 +28,86 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub SaveWritesAnEditWhoseRowIsStillOpen()
-        Dim panel As Panel = Panels(form)(9)
-        SelectTab(form, panel.Tab)
-        Dim last As Integer = panel.Grid.Rows.Count - 1
-        EditCell(panel, last, "7.25")
-        Assert.Equal("更新しました。", ClickReadingMessage(panel.Save))
-        Assert.Equal(7.25, Stored(panel, panel.Column, panel.Grid.Rows(last).Cells(0).Value))
-        Assert.False(panel.Save.Enabled)
-        Assert.False(panel.Cancel.Enabled)
+    Public Sub SelectingATabShowsWhatPartDBHoldsNow()
+        For Each panel As Panel In Panels(form)
+            Query("UPDATE `" & panel.Table & "` SET `" & panel.Column & "` = `" & panel.Column & "` + @p0", 1)
+        Next
+        For Each tab As Integer In {1, 2, 0}
+            SelectTab(form, tab)
+            For Each panel As Panel In Panels(form)
+                If panel.Tab = tab Then
+                    AssertShowsPartDB(panel)
+                End If
+            Next
+        Next
     End Sub
 
     <Fact>
-    Public Sub TwoCoatSolidSavesAndCancelsItsOwnTable()
-        Dim panel As Panel = Panels(form)(12)
-        SelectTab(form, panel.Tab)
-        EditCell(panel, 0, "0.95")
-        Assert.Equal("更新しました。", ClickReadingMessage(panel.Save))
-        Assert.Equal(0.95, Stored(panel, "Sisu", 1))
-        EditCell(panel, 0, "0.15")
+    Public Sub AnEditEnablesItsOwnPairAlone()
+        For i As Integer = 0 To 15
+            Using window As Form1 = ShowForm1()
+                Dim edited As Panel = Panels(window)(i)
+                SelectTab(window, edited.Tab)
+                EditCell(edited, 0, "9.5")
+                For Each panel As Panel In Panels(window)
+                    Assert.True(panel.Save.Enabled = (panel.Grid Is edited.Grid), edited.Table & ": " & panel.Table)
+                    Assert.True(panel.Cancel.Enabled = (panel.Grid Is edited.Grid), edited.Table & ": " & panel.Table)
+                Next
+            End Using
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Each edit is in the first row, which has been current since the tab filled, so the row is
+    ''' still open when 更新 is pressed; in 2トーン割増 it is also the last and only row.
+    ''' </summary>
+    <Fact>
+    Public Sub SaveWritesTheEditToItsPanelsOwnTable()
+        For Each panel As Panel In Panels(form)
+            SelectTab(form, panel.Tab)
+            Dim key As Object = panel.Grid.Rows(0).Cells(0).Value
+            EditCell(panel, 0, "9.5")
+            Assert.Equal("更新しました。", ClickReadingMessage(panel.Save))
+            Assert.Equal(9.5, Stored(panel, key))
+            Assert.False(panel.Save.Enabled, panel.Table)
+            Assert.False(panel.Cancel.Enabled, panel.Table)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub CancelShowsWhatPartDBHoldsAgain()
+        For Each panel As Panel In Panels(form)
+            SelectTab(form, panel.Tab)
+            EditCell(panel, 0, "9.5")
+            Assert.Null(ClickReadingMessage(panel.Cancel))
+            AssertShowsPartDB(panel)
+            Assert.False(panel.Save.Enabled, panel.Table)
+            Assert.False(panel.Cancel.Enabled, panel.Table)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub CloseOnEachTabClosesTheWindow()
+        For Each tab As Integer In {0, 1, 2}
+            Using window As Form1 = ShowForm1()
+                SelectTab(window, tab)
+                CType(window.Tab1.TabPages(tab).Controls.Find("BtnExtT" & (tab + 1), False)(0), Button).PerformClick()
+                Application.DoEvents()
+                Assert.True(window.IsDisposed, "tab " & tab)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ASaveThatPartDBRefusesLeavesThePairEnabledUntilCancel()
+        Dim panel As Panel = Panels(form)(3)
+        Query("DELETE FROM `BanpaDB` WHERE `BmpNo` = @p0", panel.Grid.Rows(0).Cells(0).Value)
+        EditCell(panel, 0, "9.5")
+        Assert.Null(ClickReadingMessage(panel.Save))
+        Assert.True(panel.Save.Enabled)
+        Assert.True(panel.Cancel.Enabled)
         ClickReadingMessage(panel.Cancel)
-        Assert.Equal(0.95, panel.Grid.Rows(0).Cells(2).Value)
+        AssertShowsPartDB(panel)
         Assert.False(panel.Save.Enabled)
         Assert.False(panel.Cancel.Enabled)
     End Sub

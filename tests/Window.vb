@@ -43,10 +43,6 @@ Public Module Window
                 Return CType(page.Parent, TabControl).TabPages.IndexOf(CType(page, TabPage))
             End Get
         End Property
-
-        Public Overrides Function ToString() As String
-            Return Table
-        End Function
     End Class
 
     Public Function Panels(form As Form1) As Panel()
@@ -95,9 +91,9 @@ Public Module Window
         End Using
     End Function
 
-    ''' <summary>The value that PartDB holds for one cell of a panel's table.</summary>
-    Public Function Stored(panel As Panel, column As String, key As Object) As Object
-        Return Query("SELECT `" & column & "` FROM `" & panel.Table & "` WHERE `" & panel.Key & "` = @p0", key).Rows(0)(0)
+    ''' <summary>The value that PartDB holds in the panel's number column, in the row with this key.</summary>
+    Public Function Stored(panel As Panel, key As Object) As Object
+        Return Query("SELECT `" & panel.Column & "` FROM `" & panel.Table & "` WHERE `" & panel.Key & "` = @p0", key).Rows(0)(0)
     End Function
 
     Public Function ShowForm1() As Form1
