@@ -22,8 +22,7 @@ Public Class Form1Tests
             If panel.Tab = 0 Then
                 AssertShowsPartDB(panel)
             End If
-            Assert.False(panel.Save.Enabled, panel.Table)
-            Assert.False(panel.Cancel.Enabled, panel.Table)
+            AssertPair(panel, False)
         Next
     End Sub
 
@@ -50,8 +49,7 @@ Public Class Form1Tests
                 SelectTab(window, edited.Tab)
                 EditCell(edited, 0, "9.5")
                 For Each panel As Panel In Panels(window)
-                    Assert.True(panel.Save.Enabled = (panel.Grid Is edited.Grid), edited.Table & ": " & panel.Table)
-                    Assert.True(panel.Cancel.Enabled = (panel.Grid Is edited.Grid), edited.Table & ": " & panel.Table)
+                    AssertPair(panel, panel.Grid Is edited.Grid)
                 Next
             End Using
         Next
@@ -69,8 +67,7 @@ Public Class Form1Tests
             EditCell(panel, 0, "9.5")
             Assert.Equal("更新しました。", ClickReadingMessage(panel.Save))
             Assert.Equal(9.5, Stored(panel, key))
-            Assert.False(panel.Save.Enabled, panel.Table)
-            Assert.False(panel.Cancel.Enabled, panel.Table)
+            AssertPair(panel, False)
         Next
     End Sub
 
@@ -81,8 +78,7 @@ Public Class Form1Tests
             EditCell(panel, 0, "9.5")
             Assert.Null(ClickReadingMessage(panel.Cancel))
             AssertShowsPartDB(panel)
-            Assert.False(panel.Save.Enabled, panel.Table)
-            Assert.False(panel.Cancel.Enabled, panel.Table)
+            AssertPair(panel, False)
         Next
     End Sub
 
@@ -91,7 +87,8 @@ Public Class Form1Tests
         For Each tab As Integer In {0, 1, 2}
             Using window As Form1 = ShowForm1()
                 SelectTab(window, tab)
-                CType(window.Tab1.TabPages(tab).Controls.Find("BtnExtT" & (tab + 1), False)(0), Button).PerformClick()
+                Dim close As Button = {window.BtnExtT1, window.BtnExtT2, window.BtnExtT3}(tab)
+                close.PerformClick()
                 Application.DoEvents()
                 Assert.True(window.IsDisposed, "tab " & tab)
             End Using
@@ -104,12 +101,10 @@ Public Class Form1Tests
         Query("DELETE FROM `BanpaDB` WHERE `BmpNo` = @p0", panel.Grid.Rows(0).Cells(0).Value)
         EditCell(panel, 0, "9.5")
         Assert.Null(ClickReadingMessage(panel.Save))
-        Assert.True(panel.Save.Enabled)
-        Assert.True(panel.Cancel.Enabled)
+        AssertPair(panel, True)
         ClickReadingMessage(panel.Cancel)
         AssertShowsPartDB(panel)
-        Assert.False(panel.Save.Enabled)
-        Assert.False(panel.Cancel.Enabled)
+        AssertPair(panel, False)
     End Sub
 
 End Class

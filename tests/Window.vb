@@ -149,6 +149,12 @@ Public Module Window
         Return message
     End Function
 
+    ''' <summary>Asserts that a panel's 更新 and Cancel are both enabled, or both disabled.</summary>
+    Public Sub AssertPair(panel As Panel, enabled As Boolean)
+        Assert.True(panel.Save.Enabled = enabled, panel.Table & " 更新")
+        Assert.True(panel.Cancel.Enabled = enabled, panel.Table & " Cancel")
+    End Sub
+
     ''' <summary>Asserts that a grid shows, row by row and cell by cell, what PartDB holds.</summary>
     Public Sub AssertShowsPartDB(panel As Panel)
         Dim rows As DataTable = Query("SELECT * FROM `" & panel.Table & "` ORDER BY `" & panel.Key & "`")
