@@ -134,10 +134,9 @@ Partial Public Class Form1
                     Me.TabP3.Refresh()
             End Select
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Tab1.SelectedTab.Text)
         End Try
-        ' Outside the Try, so the wait cursor is cleared even when a Fill throws and the empty
-        ' catch swallows the error.
+        ' Outside the Try, so the wait cursor is cleared even when a Fill throws.
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -160,9 +159,9 @@ Partial Public Class Form1
             ' error.
             MessageBox.Show("更新しました。", "ﾊﾞﾝﾊﾟｰ別調色")
         Catch ex As Exception
-
-            ' On any failure the pair is left enabled, so the user can still retry the save or
-            ' cancel. No message is shown.
+            MessageBox.Show(ex.Message, "ﾊﾞﾝﾊﾟｰ別調色")
+            ' On any failure the error is shown and the pair is left enabled, so the user can
+            ' still retry the save or cancel.
             Exit Sub
         End Try
         ' Reached only after Update succeeds. The grid now matches the database, so the pair is
@@ -200,7 +199,7 @@ Partial Public Class Form1
             taBampaJyoukenDB.Update(Me.DsPartDB.BampaJyoukenDB)
             MessageBox.Show("更新しました。", "ﾊﾞﾝﾊﾟｰ条件")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ﾊﾞﾝﾊﾟｰ条件")
             Exit Sub
         End Try
         BtnEnt(False, 2)
@@ -228,7 +227,7 @@ Partial Public Class Form1
             taBampaTantaiDB.Update(Me.DsPartDB.BampaTantaiDB)
             MessageBox.Show("更新しました。", "単体作業")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "単体作業")
             Exit Sub
         End Try
         BtnEnt(False, 3)
@@ -256,7 +255,7 @@ Partial Public Class Form1
             taBanpaDB.Update(Me.DsPartDB.BanpaDB)
             MessageBox.Show("更新しました。", "ﾊﾞﾝﾊﾟｰ作業")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ﾊﾞﾝﾊﾟｰ作業")
             Exit Sub
         End Try
         BtnEnt(False, 4)
@@ -317,7 +316,7 @@ Partial Public Class Form1
             TaSasyuDB.Update(Me.DsPartDB.SasyuDB)
             MessageBox.Show("更新しました。", "ﾄﾞｱｻｯｼｭ作業")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ﾄﾞｱｻｯｼｭ作業")
             Exit Sub
         End Try
         BtnEnt(False, 11)
@@ -332,7 +331,7 @@ Partial Public Class Form1
             TaSutoraip.Update(Me.DsPartDB.Sutoraip)
             MessageBox.Show("更新しました。", "ｽﾄﾗｲﾌﾟ作業")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ｽﾄﾗｲﾌﾟ作業")
             Exit Sub
         End Try
         BtnEnt(False, 12)
@@ -347,7 +346,7 @@ Partial Public Class Form1
             TaSeelingDB.Update(Me.DsPartDB.SeelingDB)
             MessageBox.Show("更新しました。", "ｼｰﾘﾝｸﾞ作業")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ｼｰﾘﾝｸﾞ作業")
             Exit Sub
         End Try
         BtnEnt(False, 13)
@@ -362,7 +361,7 @@ Partial Public Class Form1
             TaWaxDB.Update(Me.DsPartDB.WaxDB)
             MessageBox.Show("更新しました。", "防錆ﾜｯｸｽ作業")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "防錆ﾜｯｸｽ作業")
             Exit Sub
         End Try
         BtnEnt(False, 14)
@@ -377,7 +376,7 @@ Partial Public Class Form1
             TaBoothDB.Update(Me.DsPartDB.BoothDB)
             MessageBox.Show("更新しました。", "ﾌﾞｰｽ加算")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ﾌﾞｰｽ加算")
             Exit Sub
         End Try
         BtnEnt(False, 15)
@@ -392,7 +391,7 @@ Partial Public Class Form1
             TaM_2Tone.Update(Me.DsPartDB.M_2Tone)
             MessageBox.Show("更新しました。", "2ﾄｰﾝ加算")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "2ﾄｰﾝ加算")
             Exit Sub
         End Try
         BtnEnt(False, 16)
@@ -507,7 +506,7 @@ Partial Public Class Form1
             TaNaibanPaintDB.Update(Me.DsPartDB.NaibanPaintDB)
             MessageBox.Show("更新しました。", "内板塗装作業")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "内板塗装作業")
             Exit Sub
         End Try
         BtnEnt(False, 21)
@@ -522,7 +521,7 @@ Partial Public Class Form1
             TaTeiInpeiDB.Update(Me.DsPartDB.TeiInpeiDB)
             MessageBox.Show("更新しました。", "低隠蔽塗装割増")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "低隠蔽塗装割増")
             Exit Sub
         End Try
         BtnEnt(False, 22)
@@ -537,7 +536,7 @@ Partial Public Class Form1
             TaSoridTone.Update(Me.DsPartDB.SoridTone)
             MessageBox.Show("更新しました。", "2コートソリッド割増")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "2コートソリッド割増")
             Exit Sub
         End Try
         BtnEnt(False, 23)
@@ -552,7 +551,7 @@ Partial Public Class Form1
             TaPZairyohi.Update(Me.DsPartDB.PZairyohi)
             MessageBox.Show("更新しました。", "塗装材料費")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "塗装材料費")
             Exit Sub
         End Try
         BtnEnt(False, 24)
@@ -567,7 +566,7 @@ Partial Public Class Form1
             TaZairyo_warimasi.Update(Me.DsPartDB.Zairyo_warimasi)
             MessageBox.Show("更新しました。", "塗装材料費割増")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "塗装材料費割増")
             Exit Sub
         End Try
         BtnEnt(False, 25)
@@ -582,7 +581,7 @@ Partial Public Class Form1
             TaM_KihonSisu.Update(Me.DsPartDB.M_KihonSisu)
             MessageBox.Show("更新しました。", "基礎加算")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "基礎加算")
             Exit Sub
         End Try
         BtnEnt(False, 26)

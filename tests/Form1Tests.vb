@@ -96,15 +96,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ASaveThatPartDBRefusesLeavesThePairEnabledUntilCancel()
-        Dim panel As Panel = Panels(form)(3)
-        Query("DELETE FROM `BanpaDB` WHERE `BmpNo` = @p0", panel.Grid.Rows(0).Cells(0).Value)
-        EditCell(panel, 0, "9.5")
-        Assert.Null(ClickReadingMessage(panel.Save))
-        AssertPair(panel, True)
-        ClickReadingMessage(panel.Cancel)
-        AssertShowsPartDB(panel)
-        AssertPair(panel, False)
+    Public Sub ASaveThatPartDBRefusesShowsItsErrorAndLeavesThePairEnabledUntilCancel()
+        For Each panel As Panel In Panels(form)
+            SelectTab(form, panel.Tab)
+            Query("DELETE FROM `" & panel.Table & "` WHERE `" & panel.Key & "` = @p0", panel.Grid.Rows(0).Cells(0).Value)
+            EditCell(panel, 0, "9.5")
+            Assert.Contains("Concurrency", ClickReadingMessage(panel.Save))
+            AssertPair(panel, True)
+            ClickReadingMessage(panel.Cancel)
+            AssertShowsPartDB(panel)
+            AssertPair(panel, False)
+        Next
     End Sub
 
 End Class
