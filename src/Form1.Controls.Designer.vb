@@ -22,7 +22,7 @@ Partial Public Class Form1
     Friend WithEvents taBampaTantaiDB As FenreVik.dsPartDBTableAdapters.BampaTantaiDBTableAdapter
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents dgBampaTantaiDB As System.Windows.Forms.DataGridView
-    Friend WithEvents bsBanpaDBB As System.Windows.Forms.BindingSource
+    Friend WithEvents bsBanpaDB As System.Windows.Forms.BindingSource
     Friend WithEvents taBanpaDB As FenreVik.dsPartDBTableAdapters.BanpaDBTableAdapter
     Friend WithEvents dgBanpaDB As System.Windows.Forms.DataGridView
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel

@@ -29,7 +29,7 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn15 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.bsBanpaDBB = New System.Windows.Forms.BindingSource(Me.components)
+        Me.bsBanpaDB = New System.Windows.Forms.BindingSource(Me.components)
         Me.DsPartDB = New FenreVik.dsPartDB()
         Me.BtnCan4 = New System.Windows.Forms.Button()
         Me.BtnEdit4 = New System.Windows.Forms.Button()
@@ -208,7 +208,7 @@ Partial Class Form1
         Me.TabP1.SuspendLayout()
         Me.Panel4.SuspendLayout()
         CType(Me.dgBanpaDB, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.bsBanpaDBB, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.bsBanpaDB, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DsPartDB, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TableLayoutPanel1.SuspendLayout()
         Me.Panel1.SuspendLayout()
@@ -356,7 +356,7 @@ Partial Class Form1
         Me.dgBanpaDB.AutoGenerateColumns = False
         Me.dgBanpaDB.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgBanpaDB.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16})
-        Me.dgBanpaDB.DataSource = Me.bsBanpaDBB
+        Me.dgBanpaDB.DataSource = Me.bsBanpaDB
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
@@ -420,10 +420,10 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn16.HeaderText = "数値"
         Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
         '
-        'bsBanpaDBB
+        'bsBanpaDB
         '
-        Me.bsBanpaDBB.DataMember = "BanpaDB"
-        Me.bsBanpaDBB.DataSource = Me.DsPartDB
+        Me.bsBanpaDB.DataMember = "BanpaDB"
+        Me.bsBanpaDB.DataSource = Me.DsPartDB
         '
         'DsPartDB
         '
@@ -2135,7 +2135,7 @@ Partial Class Form1
         Me.Panel4.ResumeLayout(False)
         Me.Panel4.PerformLayout()
         CType(Me.dgBanpaDB, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.bsBanpaDBB, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.bsBanpaDB, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DsPartDB, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)

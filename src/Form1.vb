@@ -244,13 +244,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Save for code 4. Its binding source is bsBanpaDBB.
+    ''' Save for code 4. It uses the same EndEdit-then-Update order as code 1.
     ''' </summary>
     Private Sub BtnEdit4_Click(sender As System.Object, e As System.EventArgs) Handles BtnEdit4.Click
 
         Try
             '画面を更新
-            bsBanpaDBB.EndEdit()
+            bsBanpaDB.EndEdit()
             DsPartDB.BanpaDB.GetChanges.ToString()
             taBanpaDB.Update(Me.DsPartDB.BanpaDB)
             MessageBox.Show("更新しました。", "ﾊﾞﾝﾊﾟｰ作業")
