@@ -143,7 +143,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Save for code 1. Despite the Edit name, this writes the grid's changes to the database.
     ''' </summary>
-    Private Sub BtnEdit_Click(sender As System.Object, e As System.EventArgs) Handles BtnEdit1.Click
+    Private Sub BtnEdit1_Click(sender As System.Object, e As System.EventArgs) Handles BtnEdit1.Click
 
         Try
             '画面を更新
@@ -297,7 +297,7 @@ Partial Public Class Form1
     ''' Close ends this form. Application.Exit then closes any other open forms and stops the
     ''' message loop.
     ''' </summary>
-    Private Sub BtnExt_Click(sender As System.Object, e As System.EventArgs) Handles BtnExtT1.Click
+    Private Sub BtnExtT1_Click(sender As System.Object, e As System.EventArgs) Handles BtnExtT1.Click
         Me.Close()
         System.Windows.Forms.Application.Exit()
 
