@@ -91,7 +91,7 @@ Partial Public Class Form1
         Dim indexNo As Short = 0
         Try
             'タブのIndexを保存
-            indexNo = CShort(Tab1.SelectedTab.TabIndex)
+            indexNo = Tab1.SelectedTab.TabIndex
 
             Me.Cursor = Cursors.WaitCursor
 
